@@ -16,7 +16,6 @@ Friend Module Ui
         Dim host As Control = Nothing
         Dim thread As New Thread(Sub()
                                      host = New Control()
-                                     host.CreateControl()
                                      Dim handle As IntPtr = host.Handle
                                      made.Set()
                                      Application.Run()
