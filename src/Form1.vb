@@ -11,8 +11,8 @@ Public Class Form1
     ''' </summary>
     Dim msg As String '副程式內訊丿
     ''' <summary>
-    ''' Filled only by Button1_Click and read by the size handlers (RadioButton1-3 and 13). It stays
-    ''' Nothing until Button1 has been clicked once.
+    ''' Filled only by Button1_Click and shown in its message. It stays Nothing until Button1 has
+    ''' been clicked once.
     ''' </summary>
     Dim oldname As String '原字型名稱
     ''' <summary>
@@ -26,8 +26,7 @@ Public Class Form1
     Dim oldstrikeout As Boolean ' 原字型刪除線
     ''' <summary>
     ''' Records the current font of TextBox1 and shows it. Each click overwrites the fields, so
-    ''' "original" means the font at the latest click, not at startup. Any later size choice is
-    ''' built on the name recorded here.
+    ''' "original" means the font at the latest click, not at startup.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         oldname = TextBox1.Font.Name
@@ -56,11 +55,10 @@ Public Class Form1
     ''' whichever handler runs last.
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
-        ' Builds the font from oldname and the size alone. The typeface picked in the 字型 group and
-        ' any bold, italic, underline or strikeout are dropped, and the style returns to regular.
+        ' Keeps the current typeface and style and changes the size alone.
         ' The Text must stay a number CSng accepts, for example "12" gives 12.0. A label such as
         ' "12pt" throws InvalidCastException.
-        TextBox1.Font = New Font(oldname, CSng(RadioButton1.Text.ToString))
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton1.Text.ToString), TextBox1.Font.Style)
 
     End Sub
 
@@ -68,14 +66,14 @@ Public Class Form1
     ''' Same as RadioButton1 but with the size from this button's Text, "14" in the designer.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        TextBox1.Font = New Font(oldname, CSng(RadioButton2.Text.ToString))
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton2.Text.ToString), TextBox1.Font.Style)
     End Sub
 
     ''' <summary>
     ''' Same as RadioButton1 but with the size from this button's Text, "18" in the designer.
     ''' </summary>
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
-        TextBox1.Font = New Font(oldname, CSng(RadioButton3.Text.ToString))
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton3.Text.ToString), TextBox1.Font.Style)
     End Sub
 
 
@@ -83,25 +81,24 @@ Public Class Form1
     ''' Runs on both check and uncheck, like every CheckedChanged handler here.
     ''' </summary>
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
-        ' New Font(Font, FontStyle) keeps the family and size of the current font and replaces the
-        ' whole style. An underline or strikeout set from the 底線或刪除線 group is removed, even while
-        ' its button stays checked.
-        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Bold)
+        ' New Font(Font, FontStyle) keeps the family and size of the current font. Its underline or
+        ' strikeout is carried over, so the 底線或刪除線 choice stays while its button is checked.
+        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Bold Or (TextBox1.Font.Style And (Drawing.FontStyle.Underline Or Drawing.FontStyle.Strikeout)))
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
-        ' Replaces the whole style with italic only, keeping the family and size.
-        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Italic)
+        ' Sets italic in place of bold, keeping the family, size, underline and strikeout.
+        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Italic Or (TextBox1.Font.Style And (Drawing.FontStyle.Underline Or Drawing.FontStyle.Strikeout)))
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         ' FontStyle is a flags enum, so Or combines values: Italic (2) Or Bold (1) gives 3.
-        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Italic Or Drawing.FontStyle.Bold)
+        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Italic Or Drawing.FontStyle.Bold Or (TextBox1.Font.Style And (Drawing.FontStyle.Underline Or Drawing.FontStyle.Strikeout)))
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
-        ' Regular is 0, so this clears bold, italic, underline and strikeout together.
-        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Regular)
+        ' Regular is 0, so this clears bold and italic and keeps underline or strikeout.
+        TextBox1.Font = New Font(TextBox1.Font, Drawing.FontStyle.Regular Or (TextBox1.Font.Style And (Drawing.FontStyle.Underline Or Drawing.FontStyle.Strikeout)))
     End Sub
 
     ''' <summary>
@@ -147,17 +144,15 @@ Public Class Form1
     Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
 
 
-        ' Only RadioButton1-3 are checked for the size. A size entered through RadioButton13 is
-        ' not read here, and with it checked the size falls back to 12. Style is reset to regular,
-        ' as Font(String, Single) carries no style.
+        ' With RadioButton13 checked, the size it set stays. The current style is kept.
         If RadioButton1.Checked Then
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton1.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton1.Text.ToString()), TextBox1.Font.Style)
         ElseIf RadioButton2.Checked Then
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton2.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton2.Text.ToString()), TextBox1.Font.Style)
         ElseIf RadioButton3.Checked Then
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton3.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton3.Text.ToString()), TextBox1.Font.Style)
         Else
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), 12)
+            TextBox1.Font = New Font(RadioButton10.Text.ToString(), If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
         End If
 
     End Sub
@@ -169,13 +164,13 @@ Public Class Form1
 
 
         If RadioButton1.Checked Then
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton1.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton1.Text.ToString()), TextBox1.Font.Style)
         ElseIf RadioButton2.Checked Then
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton2.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton2.Text.ToString()), TextBox1.Font.Style)
         ElseIf RadioButton3.Checked Then
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton3.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton3.Text.ToString()), TextBox1.Font.Style)
         Else
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), 12)
+            TextBox1.Font = New Font(RadioButton11.Text.ToString(), If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
         End If
 
     End Sub
@@ -186,13 +181,13 @@ Public Class Form1
     Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged
 
         If RadioButton1.Checked Then
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton1.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton1.Text.ToString()), TextBox1.Font.Style)
         ElseIf RadioButton2.Checked Then
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton2.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton2.Text.ToString()), TextBox1.Font.Style)
         ElseIf RadioButton3.Checked Then
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton3.Text.ToString()))
+            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton3.Text.ToString()), TextBox1.Font.Style)
         Else
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), 12)
+            TextBox1.Font = New Font(RadioButton12.Text.ToString(), If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
         End If
 
     End Sub
@@ -658,10 +653,8 @@ Public Class Form1
         ' Places the text box right after the button column. At the first resize it moves from the
         ' designer's x = 116 to Button1's width, 91.
         TextBox1.Left = Button1.Width
-        ' Me.Width is the outer width including borders. With Me.Width = 1200 the box gets Left 91
-        ' and Width 1109, so its right edge is at 1200, past the client area by the border
-        ' thickness.
-        Dim a As Integer = Me.Width - Button1.Width
+        ' ClientSize leaves out the borders, so the box's right edge meets the client area's.
+        Dim a As Integer = Me.ClientSize.Width - Button1.Width
         ' Width is only set when a is positive.
         If a > 0 Then TextBox1.Width = a Else TextBox1.Height = Me.Width
     End Sub
@@ -684,9 +677,9 @@ Public Class Form1
         If Not Integer.TryParse(input, a) OrElse a <= 0 Then Exit Sub
         ' The Integer is converted to text, so entering 30 replaces the label "自訂大小" with "30".
         RadioButton13.Text = a
-        ' Re-reads the number from the label through CSng, and like the other size buttons drops
-        ' typeface and style in favour of oldname.
-        TextBox1.Font = New Font(oldname, CSng(RadioButton13.Text.ToString))
+        ' Re-reads the number from the label through CSng, and like the other size buttons keeps
+        ' the current typeface and style.
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton13.Text.ToString), TextBox1.Font.Style)
     End Sub
 
     Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged

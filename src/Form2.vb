@@ -282,7 +282,6 @@ Public Class Form2
 
             '-----------開連接，與資料庫建立連結
             Dim accessconn As New OleDbConnection(ConnStr)
-            accessconn.Open()
 
 
             '-----------對資料庫下查詢指令
@@ -291,6 +290,8 @@ Public Class Form2
             ' added before the end value.
             dadapter.SelectCommand.Parameters.Add("?", OleDbType.Double).Value = CDbl(Tex1)
             dadapter.SelectCommand.Parameters.Add("?", OleDbType.Double).Value = CDbl(Tex2)
+            ' Opened once both values have converted, so text CDbl rejects leaves no connection open.
+            accessconn.Open()
 
             '-----------將資料放入dataset
             Dim datasets As New DataSet
@@ -313,7 +314,7 @@ Public Class Form2
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Dim num As Integer
+        Dim num As Double
         ' Val returns 0 for text that does not start with a number, so a non-numeric start gives
         ' an end of 200. For example, 100 gives 300. Every edit of the start box overwrites the
         ' end box.

@@ -37,15 +37,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SizeButtonsGiveTheRecordedNameTheirSize()
+    Public Sub SizeButtonsKeepTheTypefaceAndStyle()
         Ui.Run(Sub()
                    Dim form As Form1 = Ui.NewForm1()
-                   Dim recorded As String = form.TextBox1.Font.Name
-                   Ui.Answer(AddressOf form.Button1.PerformClick)
-                   form.TextBox1.Font = New Font(FontFamily.GenericMonospace, 9)
+                   form.RadioButton4.PerformClick()
                    form.RadioButton2.PerformClick()
-                   Assert.Equal(recorded, form.TextBox1.Font.Name)
+                   Assert.Equal(FontStyle.Bold, form.TextBox1.Font.Style)
                    Assert.Equal(14.0F, form.TextBox1.Font.Size)
+                   Ui.Answer(AddressOf form.Button1.PerformClick)
+                   form.RadioButton12.PerformClick()
+                   Dim chosen As String = form.TextBox1.Font.Name
+                   form.RadioButton3.PerformClick()
+                   Assert.Equal(chosen, form.TextBox1.Font.Name)
+                   Assert.Equal(FontStyle.Bold, form.TextBox1.Font.Style)
+                   Assert.Equal(18.0F, form.TextBox1.Font.Size)
                End Sub)
     End Sub
 
@@ -143,7 +148,7 @@ Public Class Form1Tests
                    Dim form As Form1 = Ui.NewForm1()
                    form.Width = 900
                    Assert.Equal(form.Button1.Width, form.TextBox1.Left)
-                   Assert.Equal(900 - form.Button1.Width, form.TextBox1.Width)
+                   Assert.Equal(form.ClientSize.Width - form.Button1.Width, form.TextBox1.Width)
                End Sub)
     End Sub
 
