@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 Public Class Form2
     Dim GlobalDs As New DataSet
 
-    Private Sub BtnLoad_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
+    Private Sub BtnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
         Try
             '----------連接字串
             Dim ConnStr As String = ""
