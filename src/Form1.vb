@@ -58,7 +58,7 @@ Public Class Form1
         ' Keeps the current typeface and style and changes the size alone.
         ' The Text must stay a number CSng accepts, for example "12" gives 12.0. A label such as
         ' "12pt" throws InvalidCastException.
-        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton1.Text.ToString), TextBox1.Font.Style)
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton1.Text), TextBox1.Font.Style)
 
     End Sub
 
@@ -66,14 +66,14 @@ Public Class Form1
     ''' Same as RadioButton1 but with the size from this button's Text, "14" in the designer.
     ''' </summary>
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
-        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton2.Text.ToString), TextBox1.Font.Style)
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton2.Text), TextBox1.Font.Style)
     End Sub
 
     ''' <summary>
     ''' Same as RadioButton1 but with the size from this button's Text, "18" in the designer.
     ''' </summary>
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
-        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton3.Text.ToString), TextBox1.Font.Style)
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton3.Text), TextBox1.Font.Style)
     End Sub
 
 
@@ -146,13 +146,13 @@ Public Class Form1
 
         ' With RadioButton13 checked, the size it set stays. The current style is kept.
         If RadioButton1.Checked Then
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton1.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton10.Text, CSng(RadioButton1.Text), TextBox1.Font.Style)
         ElseIf RadioButton2.Checked Then
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton2.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton10.Text, CSng(RadioButton2.Text), TextBox1.Font.Style)
         ElseIf RadioButton3.Checked Then
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), CSng(RadioButton3.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton10.Text, CSng(RadioButton3.Text), TextBox1.Font.Style)
         Else
-            TextBox1.Font = New Font(RadioButton10.Text.ToString(), If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton10.Text, If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
         End If
 
     End Sub
@@ -164,13 +164,13 @@ Public Class Form1
 
 
         If RadioButton1.Checked Then
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton1.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton11.Text, CSng(RadioButton1.Text), TextBox1.Font.Style)
         ElseIf RadioButton2.Checked Then
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton2.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton11.Text, CSng(RadioButton2.Text), TextBox1.Font.Style)
         ElseIf RadioButton3.Checked Then
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), CSng(RadioButton3.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton11.Text, CSng(RadioButton3.Text), TextBox1.Font.Style)
         Else
-            TextBox1.Font = New Font(RadioButton11.Text.ToString(), If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton11.Text, If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
         End If
 
     End Sub
@@ -181,13 +181,13 @@ Public Class Form1
     Private Sub RadioButton12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton12.CheckedChanged
 
         If RadioButton1.Checked Then
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton1.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton12.Text, CSng(RadioButton1.Text), TextBox1.Font.Style)
         ElseIf RadioButton2.Checked Then
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton2.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton12.Text, CSng(RadioButton2.Text), TextBox1.Font.Style)
         ElseIf RadioButton3.Checked Then
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), CSng(RadioButton3.Text.ToString()), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton12.Text, CSng(RadioButton3.Text), TextBox1.Font.Style)
         Else
-            TextBox1.Font = New Font(RadioButton12.Text.ToString(), If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
+            TextBox1.Font = New Font(RadioButton12.Text, If(RadioButton13.Checked, TextBox1.Font.Size, 12), TextBox1.Font.Style)
         End If
 
     End Sub
@@ -679,7 +679,7 @@ Public Class Form1
         RadioButton13.Text = a
         ' Re-reads the number from the label through CSng, and like the other size buttons keeps
         ' the current typeface and style.
-        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton13.Text.ToString), TextBox1.Font.Style)
+        TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton13.Text), TextBox1.Font.Style)
     End Sub
 
     Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged

@@ -76,7 +76,7 @@ Public Class Form2
 
             '----------資料適配器
             Dim dadapter As OleDbDataAdapter
-            Dim EntryName As String = keyword.Text.ToString
+            Dim EntryName As String = keyword.Text
 
             '----------select命令字串
             Dim cmdStr As String = "Select 識別碼, 內容 From web"
@@ -193,7 +193,7 @@ Public Class Form2
 
             '----------資料適配器
             Dim dadapter As OleDbDataAdapter
-            Dim EntryName As String = ComboBox1.Text.ToString
+            Dim EntryName As String = ComboBox1.Text
 
             '----------select命令字串
             Dim cmdStr As String = "Select 識別碼, 內容 From web"
@@ -264,8 +264,8 @@ Public Class Form2
             Const DbFilePath As String = "Data Source=C:\便當\web教本.mdb"
             ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;" + DbFilePath
 
-            Tex1 = TextBox1.Text.ToString
-            Tex2 = TextBox2.Text.ToString
+            Tex1 = TextBox1.Text
+            Tex2 = TextBox2.Text
             '----------資料適配器
             Dim dadapter As OleDbDataAdapter
             cmdStr = "SELECT 識別碼,內容 FROM web" & " Where (識別碼 BETWEEN ? AND ? )"
