@@ -76,12 +76,11 @@ Public Class Form2
 
             '----------資料適配器
             Dim dadapter As OleDbDataAdapter
-            Dim EntryName As String = keyword.Text
 
             '----------select命令字串
             Dim cmdStr As String = "Select 識別碼, 內容 From web"
 
-            Dim whereStr As String = EntryName
+            Dim whereStr As String = keyword.Text
 
             ' Only a single space skips the filter. An empty box still builds the pattern "%%",
             ' which matches every row whose 內容 is not null.
@@ -142,9 +141,7 @@ Public Class Form2
     ''' clears it.
     ''' </summary>
     Private Sub ComboBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.Click
-        Dim cn As Integer
-        cn = ComboBox1.Items.Count
-        If cn <= 0 Then
+        If ComboBox1.Items.Count <= 0 Then
             ComboBox1.Items.Add("select")
             ComboBox1.Items.Add("label")
             ComboBox1.Items.Add("textbox")
@@ -193,12 +190,11 @@ Public Class Form2
 
             '----------資料適配器
             Dim dadapter As OleDbDataAdapter
-            Dim EntryName As String = ComboBox1.Text
 
             '----------select命令字串
             Dim cmdStr As String = "Select 識別碼, 內容 From web"
 
-            Dim whereStr As String = EntryName
+            Dim whereStr As String = ComboBox1.Text
 
             ' This follows the same single-space rule as the text box search. The combo's typed or
             ' picked text becomes the Like pattern.
@@ -257,15 +253,10 @@ Public Class Form2
         Try
             '----------連接字串
             Dim ConnStr As String = ""
-            Dim Tex1, Tex2 As String
-            Tex1 = ""
-            Tex2 = ""
             Dim cmdStr As String = ""
             Const DbFilePath As String = "Data Source=C:\便當\web教本.mdb"
             ConnStr = "Provider=Microsoft.Jet.OLEDB.4.0;" + DbFilePath
 
-            Tex1 = TextBox1.Text
-            Tex2 = TextBox2.Text
             '----------資料適配器
             Dim dadapter As OleDbDataAdapter
             cmdStr = "SELECT 識別碼,內容 FROM web" & " Where (識別碼 BETWEEN ? AND ? )"
@@ -288,8 +279,8 @@ Public Class Form2
             dadapter = New OleDbDataAdapter(cmdStr, accessconn)
             ' OleDb matches "?" placeholders by position, not name, so the start value must be
             ' added before the end value.
-            dadapter.SelectCommand.Parameters.Add("?", OleDbType.Double).Value = CDbl(Tex1)
-            dadapter.SelectCommand.Parameters.Add("?", OleDbType.Double).Value = CDbl(Tex2)
+            dadapter.SelectCommand.Parameters.Add("?", OleDbType.Double).Value = CDbl(TextBox1.Text)
+            dadapter.SelectCommand.Parameters.Add("?", OleDbType.Double).Value = CDbl(TextBox2.Text)
             ' Opened once both values have converted, so text CDbl rejects leaves no connection open.
             accessconn.Open()
 
@@ -314,12 +305,10 @@ Public Class Form2
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Dim num As Double
         ' Val returns 0 for text that does not start with a number, so a non-numeric start gives
         ' an end of 200. For example, 100 gives 300. Every edit of the start box overwrites the
         ' end box.
-        num = Val(TextBox1.Text) + 200
-        TextBox2.Text = num
+        TextBox2.Text = Val(TextBox1.Text) + 200
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
