@@ -654,9 +654,9 @@ Public Class Form1
         ' designer's x = 116 to Button1's width, 91.
         TextBox1.Left = Button1.Width
         ' ClientSize leaves out the borders, so the box's right edge meets the client area's.
-        Dim a As Integer = Me.ClientSize.Width - Button1.Width
-        ' Width is only set when a is positive.
-        If a > 0 Then TextBox1.Width = a Else TextBox1.Height = Me.Width
+        Dim boxWidth As Integer = Me.ClientSize.Width - Button1.Width
+        ' Width is only set when boxWidth is positive.
+        If boxWidth > 0 Then TextBox1.Width = boxWidth Else TextBox1.Height = Me.Width
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -668,15 +668,15 @@ Public Class Form1
     ''' button is already checked.
     ''' </summary>
     Private Sub RadioButton13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton13.Click
-        Dim a As Integer
+        Dim fontSize As Integer
         ' The default 22 is passed as an Integer and shown as the text "22". Cancel returns an
         ' empty string, which fails TryParse.
         Dim input As String = InputBox("請自行輸入字型大小 : ", "自己設定字型大小", 22)
         ' Accepts whole positive numbers only. "10.5", "0", "-3" and empty input leave the font
         ' unchanged, and a Font size must be greater than zero.
-        If Not Integer.TryParse(input, a) OrElse a <= 0 Then Exit Sub
+        If Not Integer.TryParse(input, fontSize) OrElse fontSize <= 0 Then Exit Sub
         ' The Integer is converted to text, so entering 30 replaces the label "自訂大小" with "30".
-        RadioButton13.Text = a
+        RadioButton13.Text = fontSize
         ' Re-reads the number from the label through CSng, and like the other size buttons keeps
         ' the current typeface and style.
         TextBox1.Font = New Font(TextBox1.Font.Name, CSng(RadioButton13.Text), TextBox1.Font.Style)
